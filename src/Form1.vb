@@ -65,9 +65,9 @@ Public Class Form1
         Me.Text = "Bukkit Configurator " + Resources2.CurrentVersion + " Made by " + Resources2.Manufacturer
         ' A value of 0 marks the first launch. It is set to 1 so the message is not shown again
         ' while the flag keeps that value.
-        If (SettingsProvider.Settings.Runnedbefore = 0) Then
+        If (My.Settings.Runnedbefore = 0) Then
             MsgBox(Resources2.Information, MsgBoxStyle.Information, "Information")
-            SettingsProvider.Settings.Runnedbefore = 1
+            My.Settings.Runnedbefore = 1
         End If
     End Sub
 
@@ -353,6 +353,6 @@ Public Class Form1
     End Sub
 
     Private Sub AboutButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutButton.Click
-        AppHost.Forms.ops.Show()
+        My.Forms.ops.Show()
     End Sub
 End Class

@@ -15,6 +15,7 @@ Public Class frmMain
         Application.EnableVisualStyles()
         Application.DoEvents()
         Application.Run(New frmMain)
+        My.Settings.Save()
         Application.Exit()
     End Sub
     Private Sub txtURL_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtURL.GotFocus
@@ -64,25 +65,25 @@ Public Class frmMain
         Dim Select_Ram As Integer
         ' When the box is checked, the typed value wins over the preset list. Text that isn't
         ' a whole number throws here.
-        If configurationdialog.CheckBox1.CheckState = CheckState.Checked Then
-            Select_Ram = configurationdialog.TextBox3.Text
-        ElseIf configurationdialog.ComboBox1.Value = 0 Then
+        If Form1.ManualMemCheckBox.CheckState = CheckState.Checked Then
+            Select_Ram = Form1.ManualMemTextBox.Text
+        ElseIf Form1.MemTrackBar.Value = 0 Then
             Select_Ram = 512
-        ElseIf configurationdialog.ComboBox1.Value = 1 Then
+        ElseIf Form1.MemTrackBar.Value = 1 Then
             Select_Ram = 1024
-        ElseIf configurationdialog.ComboBox1.Value = 2 Then
+        ElseIf Form1.MemTrackBar.Value = 2 Then
             Select_Ram = 1536
-        ElseIf configurationdialog.ComboBox1.Value = 3 Then
+        ElseIf Form1.MemTrackBar.Value = 3 Then
             Select_Ram = 2048
-        ElseIf configurationdialog.ComboBox1.Value = 4 Then
+        ElseIf Form1.MemTrackBar.Value = 4 Then
             Select_Ram = 2560
-        ElseIf configurationdialog.ComboBox1.Value = 5 Then
+        ElseIf Form1.MemTrackBar.Value = 5 Then
             Select_Ram = 3072
-        ElseIf configurationdialog.ComboBox1.Value = 6 Then
+        ElseIf Form1.MemTrackBar.Value = 6 Then
             Select_Ram = 3584
-        ElseIf configurationdialog.ComboBox1.Value = 7 Then
+        ElseIf Form1.MemTrackBar.Value = 7 Then
             Select_Ram = 4096
-        ElseIf configurationdialog.ComboBox1.Value = 8 Then
+        ElseIf Form1.MemTrackBar.Value = 8 Then
             Select_Ram = 4608
         End If
 
@@ -116,6 +117,7 @@ Public Class frmMain
     ' this program will simply download a file given a url and place it in the save directory
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblProgress.Text = String.Empty
+        Form1.Show()
     End Sub
 
     Private Sub txtURL_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtURL.TextChanged
