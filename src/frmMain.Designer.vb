@@ -37,13 +37,11 @@ Partial Class frmMain
         '
         'txtURL
         '
-        Me.txtURL.Enabled = False
         Me.txtURL.Location = New System.Drawing.Point(9, 78)
         Me.txtURL.Name = "txtURL"
         Me.txtURL.Size = New System.Drawing.Size(167, 20)
         Me.txtURL.TabIndex = 0
         Me.txtURL.Text = "What Version Do You Want?"
-        Me.txtURL.Visible = False
         '
         'ProgBar
         '
@@ -91,7 +89,7 @@ Partial Class frmMain
         'frmMain
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(392, 93)
+        Me.ClientSize = New System.Drawing.Size(392, 103)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.lblProgress)
         Me.Controls.Add(Me.cmdClose)
