@@ -22,7 +22,8 @@ Friend Class Ui
                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
                 AddHandler timer.Tick, AddressOf ui.AnswerMessages
                 timer.Start()
-                Environment.CurrentDirectory = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+                Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+                Environment.CurrentDirectory = folder
                 Try
                     body(ui)
                 Catch ex As Exception
@@ -32,6 +33,8 @@ Friend Class Ui
                     For Each form As Form In Application.OpenForms.Cast(Of Form).ToArray()
                         form.Dispose()
                     Next
+                    Environment.CurrentDirectory = Path.GetTempPath()
+                    Directory.Delete(folder, True)
                 End Try
             End Sub)
         worker.SetApartmentState(ApartmentState.STA)
