@@ -12,9 +12,9 @@ Public Class Form1
             MemTierOneLabel.Visible = True
             MemTierTwoLabel.Visible = True
             MemTierThreeLabel.Visible = True
-            ' With the box checked but empty, the trackbar and label keep whatever they showed
-            ' before.
-            If ManualMemTextBox.Text = String.Empty Then
+            ' With the box checked but empty or not a whole number, the trackbar and label keep
+            ' whatever they showed before.
+            If Not Integer.TryParse(ManualMemTextBox.Text, Nothing) Then
 
             Else
                 Me.SetMemLabel.Text = ManualMemTextBox.Text + "MB"
@@ -72,13 +72,14 @@ Public Class Form1
     End Sub
 
     Private Sub ManualMemTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManualMemTextBox.TextChanged
-        If ManualMemTextBox.Text = String.Empty Then
+        If Not Integer.TryParse(ManualMemTextBox.Text, Nothing) Then
             memory = 1536
             MemTrackBar.Value() = 2
             Me.SetMemLabel.Text = 1536 & "MB"
             Return
         End If
-        ' The empty case returns above because converting an empty string to Integer throws.
+        ' Text that isn't a whole number in Integer's range, empty text included, returns above
+        ' because converting it to Integer could throw.
         memory = ManualMemTextBox.Text
         Me.SetMemLabel.Text = ManualMemTextBox.Text + "MB"
         ' These are the same thresholds as in the checkbox handler. Change both lists together or

@@ -63,9 +63,9 @@ Public Class frmMain
     Private Sub _Downloader_DownloadFinished() Handles _Downloader.DownloadFinished
         ' download finished succesfully
         Dim Select_Ram As Integer
-        ' When the box is checked, the typed value wins over the preset list. Text that isn't
-        ' a whole number throws here.
-        If Form1.ManualMemCheckBox.CheckState = CheckState.Checked Then
+        ' When the box is checked and holds a whole number, the typed value wins over the preset
+        ' list. Otherwise the trackbar's stop decides, as the options window shows it.
+        If Form1.ManualMemCheckBox.CheckState = CheckState.Checked AndAlso Integer.TryParse(Form1.ManualMemTextBox.Text, Nothing) Then
             Select_Ram = Form1.ManualMemTextBox.Text
         ElseIf Form1.MemTrackBar.Value = 0 Then
             Select_Ram = 512

@@ -13,6 +13,7 @@ Public Class DownloadTests
     <Theory>
     <InlineData(False, "", 4, "java -Xmx2560M -Xms1280M -jar craftbukkit.jar")>
     <InlineData(True, "1025", 1, "java -Xmx1025M -Xms512M -jar craftbukkit.jar")>
+    <InlineData(True, "", 4, "java -Xmx2560M -Xms1280M -jar craftbukkit.jar")>
     Public Sub DownloadSavesTheFileBesideTheExeAndWritesTheStartLine(ByVal manual As Boolean, ByVal typed As String, ByVal stopValue As Integer, ByVal javaLine As String)
         Dim content(50000) As Byte
         Call New Random(1).NextBytes(content)

@@ -31,6 +31,12 @@ Public Class OptionsTests
                 Assert.Equal("1536MB", options.SetMemLabel.Text)
                 Assert.True(options.MemTrackBar.Enabled)
                 Assert.False(options.ManualMemTextBox.Enabled)
+
+                ' Pasted text that isn't a number falls back to the default, unchecked or checked.
+                options.ManualMemTextBox.Text = "Defau"
+                options.ManualMemCheckBox.Checked = True
+                Assert.Equal(2, options.MemTrackBar.Value)
+                Assert.Equal("1536MB", options.SetMemLabel.Text)
             End Sub)
     End Sub
 
