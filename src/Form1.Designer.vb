@@ -85,8 +85,8 @@ Partial Class Form1
         Me.SurvivalRadioButton = New System.Windows.Forms.RadioButton()
         Me.CreativeRadioButton = New System.Windows.Forms.RadioButton()
         Me.SpawnHintLabel = New System.Windows.Forms.Label()
-        Me.SpermiumCheckBox = New System.Windows.Forms.CheckBox()
-        Me.SpermiumLabel = New System.Windows.Forms.Label()
+        Me.PremiumCheckBox = New System.Windows.Forms.CheckBox()
+        Me.PremiumLabel = New System.Windows.Forms.Label()
         Me.PlayersTextBox = New System.Windows.Forms.TextBox()
         Me.PlayersLabel = New System.Windows.Forms.Label()
         Me.PortTextBox = New System.Windows.Forms.TextBox()
@@ -709,8 +709,8 @@ Partial Class Form1
         Me.ServerGroupBox.Controls.Add(Me.SurvivalRadioButton)
         Me.ServerGroupBox.Controls.Add(Me.CreativeRadioButton)
         Me.ServerGroupBox.Controls.Add(Me.SpawnHintLabel)
-        Me.ServerGroupBox.Controls.Add(Me.SpermiumCheckBox)
-        Me.ServerGroupBox.Controls.Add(Me.SpermiumLabel)
+        Me.ServerGroupBox.Controls.Add(Me.PremiumCheckBox)
+        Me.ServerGroupBox.Controls.Add(Me.PremiumLabel)
         Me.ServerGroupBox.Controls.Add(Me.PlayersTextBox)
         Me.ServerGroupBox.Controls.Add(Me.PlayersLabel)
         Me.ServerGroupBox.Controls.Add(Me.PortTextBox)
@@ -755,25 +755,25 @@ Partial Class Form1
         Me.SpawnHintLabel.TabIndex = 8
         Me.SpawnHintLabel.Text = "GameMode:"
         '
-        'SpermiumCheckBox
+        'PremiumCheckBox
         '
-        Me.SpermiumCheckBox.AutoSize = True
-        Me.SpermiumCheckBox.Checked = True
-        Me.SpermiumCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.SpermiumCheckBox.Location = New System.Drawing.Point(84, 83)
-        Me.SpermiumCheckBox.Name = "SpermiumCheckBox"
-        Me.SpermiumCheckBox.Size = New System.Drawing.Size(15, 14)
-        Me.SpermiumCheckBox.TabIndex = 7
-        Me.SpermiumCheckBox.UseVisualStyleBackColor = True
+        Me.PremiumCheckBox.AutoSize = True
+        Me.PremiumCheckBox.Checked = True
+        Me.PremiumCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.PremiumCheckBox.Location = New System.Drawing.Point(84, 83)
+        Me.PremiumCheckBox.Name = "PremiumCheckBox"
+        Me.PremiumCheckBox.Size = New System.Drawing.Size(15, 14)
+        Me.PremiumCheckBox.TabIndex = 7
+        Me.PremiumCheckBox.UseVisualStyleBackColor = True
         '
-        'SpermiumLabel
+        'PremiumLabel
         '
-        Me.SpermiumLabel.AutoSize = True
-        Me.SpermiumLabel.Location = New System.Drawing.Point(6, 82)
-        Me.SpermiumLabel.Name = "SpermiumLabel"
-        Me.SpermiumLabel.Size = New System.Drawing.Size(74, 13)
-        Me.SpermiumLabel.TabIndex = 6
-        Me.SpermiumLabel.Text = "Enable PVP:"
+        Me.PremiumLabel.AutoSize = True
+        Me.PremiumLabel.Location = New System.Drawing.Point(6, 82)
+        Me.PremiumLabel.Name = "PremiumLabel"
+        Me.PremiumLabel.Size = New System.Drawing.Size(74, 13)
+        Me.PremiumLabel.TabIndex = 6
+        Me.PremiumLabel.Text = "Enable PVP:"
         '
         'PlayersTextBox
         '
@@ -944,8 +944,8 @@ Partial Class Form1
     Friend WithEvents PlayersTextBox As System.Windows.Forms.TextBox
     Friend WithEvents PlayersLabel As System.Windows.Forms.Label
     Friend WithEvents SpawnHintLabel As System.Windows.Forms.Label
-    Friend WithEvents SpermiumCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents SpermiumLabel As System.Windows.Forms.Label
+    Friend WithEvents PremiumCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PremiumLabel As System.Windows.Forms.Label
     Friend WithEvents SurvivalRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents CreativeRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents GenerateButton As System.Windows.Forms.Button

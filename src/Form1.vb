@@ -284,7 +284,7 @@ Public Class Form1
         Else
             animals = "No"
         End If
-        If SpermiumCheckBox.CheckState = Windows.Forms.CheckState.Checked Then
+        If PremiumCheckBox.CheckState = Windows.Forms.CheckState.Checked Then
             premium = "Yes"
         Else
             premium = "No"
@@ -340,7 +340,7 @@ Public Class Form1
             writer.WriteLine("spawn-npcs=" + npcs)
             writer.WriteLine("generate-ops=" + genops)
             writer.WriteLine("spawn-animals=" + animals)
-            ' online-mode is taken from SpermiumCheckBox.
+            ' online-mode is taken from PremiumCheckBox.
             writer.WriteLine("online-mode=" + premium)
             writer.WriteLine("pvp=" + spvp)
             writer.WriteLine("difficulty=" + diff)
