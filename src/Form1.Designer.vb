@@ -94,7 +94,7 @@ Partial Class Form1
         Me.MotdTextBox = New System.Windows.Forms.TextBox()
         Me.MotdLabel = New System.Windows.Forms.Label()
         Me.GenerateButton = New System.Windows.Forms.Button()
-        Me.AboutButton = New System.Windows.Forms.Button()
+        Me.OpsButton = New System.Windows.Forms.Button()
         Me.MemBox.SuspendLayout()
         CType(Me.MemTrackBar, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TrackGroupBox.SuspendLayout()
@@ -838,21 +838,21 @@ Partial Class Form1
         Me.GenerateButton.Text = "Generate"
         Me.GenerateButton.UseVisualStyleBackColor = True
         '
-        'AboutButton
+        'OpsButton
         '
-        Me.AboutButton.Location = New System.Drawing.Point(85, 304)
-        Me.AboutButton.Name = "AboutButton"
-        Me.AboutButton.Size = New System.Drawing.Size(75, 23)
-        Me.AboutButton.TabIndex = 7
-        Me.AboutButton.Text = "OPS Settings"
-        Me.AboutButton.UseVisualStyleBackColor = True
+        Me.OpsButton.Location = New System.Drawing.Point(85, 304)
+        Me.OpsButton.Name = "OpsButton"
+        Me.OpsButton.Size = New System.Drawing.Size(75, 23)
+        Me.OpsButton.TabIndex = 7
+        Me.OpsButton.Text = "OPS Settings"
+        Me.OpsButton.UseVisualStyleBackColor = True
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(406, 399)
-        Me.Controls.Add(Me.AboutButton)
+        Me.Controls.Add(Me.OpsButton)
         Me.Controls.Add(Me.GenerateButton)
         Me.Controls.Add(Me.ServerGroupBox)
         Me.Controls.Add(Me.OptionsGroupBox)
@@ -949,6 +949,6 @@ Partial Class Form1
     Friend WithEvents SurvivalRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents CreativeRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents GenerateButton As System.Windows.Forms.Button
-    Friend WithEvents AboutButton As System.Windows.Forms.Button
+    Friend WithEvents OpsButton As System.Windows.Forms.Button
 
 End Class

@@ -353,7 +353,7 @@ Public Class Form1
         End Using
     End Sub
 
-    Private Sub AboutButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutButton.Click
+    Private Sub OpsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpsButton.Click
         My.Forms.ops.Show()
     End Sub
 End Class
