@@ -249,10 +249,10 @@ Public Class Form1
         Dim animals As String = "Yes"
         Dim monsters As String = "Yes"
         Dim struct As String = "Yes"
-        Dim spvp As String = "No"
+        Dim pvp As String = "No"
         Dim premium As String = "Yes"
-        Dim sendplayers As String = "Yes"
-        Dim p As String = "0"
+        Dim nether As String = "Yes"
+        Dim gamemode As String = "0"
         Dim genops As String = "No"
         If result = DialogResult.Yes Then
             genops = "Yes"
@@ -261,9 +261,9 @@ Public Class Form1
         End If
 
         If NetherCheckBox.CheckState = Windows.Forms.CheckState.Checked Then
-            sendplayers = "Yes"
+            nether = "Yes"
         Else
-            sendplayers = "No"
+            nether = "No"
         End If
         ' Both known world types give an empty string, so the line written from worldtype is
         ' blank. For any other text the message appears but the file is still written.
@@ -290,9 +290,9 @@ Public Class Form1
             premium = "No"
         End If
         If PvpCheckBox.CheckState = Windows.Forms.CheckState.Checked Then
-            spvp = "Yes"
+            pvp = "Yes"
         Else
-            spvp = "No"
+            pvp = "No"
         End If
 
         ' Text that matches none of the four names keeps the default "1".
@@ -315,19 +315,19 @@ Public Class Form1
         Else
             struct = "No"
         End If
-        ' If neither button is checked, p stays "0".
+        ' If neither button is checked, gamemode stays "0".
         If CreativeRadioButton.Checked Then
-            p = "1"
+            gamemode = "1"
         ElseIf SurvivalRadioButton.Checked Then
-            p = "0"
+            gamemode = "0"
         End If
         ' This is a relative path, so the file lands in the current working directory and replaces
         ' any existing file there. Using closes the writer even if a write throws.
         Using writer As New System.IO.StreamWriter("server.properties")
             writer.WriteLine("# this is an example server properties file.")
             writer.WriteLine("# according to the command line starting args use game mode 0 for survival and game mode 1 for creative")
-            ' allow-nether is taken from NetherCheckBox through sendplayers.
-            writer.WriteLine("allow-nether=" + sendplayers)
+            ' allow-nether is taken from NetherCheckBox.
+            writer.WriteLine("allow-nether=" + nether)
             writer.WriteLine("world-name=" + WorldNameTextBox.Text)
             writer.WriteLine("server-ip=localhost")
             writer.WriteLine("")
@@ -342,9 +342,9 @@ Public Class Form1
             writer.WriteLine("spawn-animals=" + animals)
             ' online-mode is taken from PremiumCheckBox.
             writer.WriteLine("online-mode=" + premium)
-            writer.WriteLine("pvp=" + spvp)
+            writer.WriteLine("pvp=" + pvp)
             writer.WriteLine("difficulty=" + diff)
-            writer.WriteLine("gamemode=" + p)
+            writer.WriteLine("gamemode=" + gamemode)
             writer.WriteLine("max-players=" + PlayersTextBox.Text)
             writer.WriteLine("spawn-monsters=" + monsters)
             writer.WriteLine("structures=" + struct)
