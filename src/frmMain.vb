@@ -33,7 +33,6 @@ Public Class frmMain
         Me.Close()
     End Sub
     Private Sub cmdDownload_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdDownload.Click
-        Dim Exedir As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
         Try
             _Downloader = New Downloader
             _Downloader.DownloadFile(txtURL.Text, _
@@ -95,8 +94,7 @@ Public Class frmMain
         ' The bar shows full whatever position was last reported.
         ProgBar.Value = ProgBar.Maximum
         MessageBox.Show("Downloaded Succesfuly! Setting up now...")
-        Dim writer As StreamWriter = New StreamWriter("batst.bat")
-        Using writer
+        Using writer As New StreamWriter("batst.bat")
             ' Example output is "java -Xmx1024M -Xms512M -jar craftbukkit.jar". The relative
             ' file name resolves against the current working directory.
             writer.WriteLine("java -Xmx" & Select_Ram & "M -Xms" & Select_Ram_Minimize & "M -jar craftbukkit.jar")
