@@ -86,10 +86,10 @@ Public Class frmMain
             Select_Ram = 4608
         End If
 
-        Dim Select_Ram_Minimize As Integer
+        Dim Select_Ram_Minimum As Integer
         ' VB's / returns a Double, and assigning it to an Integer rounds half to even. So a
         ' custom 1025 gives 512, while every preset halves exactly (1536 gives 768).
-        Select_Ram_Minimize = Select_Ram / 2
+        Select_Ram_Minimum = Select_Ram / 2
 
         ' The bar shows full whatever position was last reported.
         ProgBar.Value = ProgBar.Maximum
@@ -97,7 +97,7 @@ Public Class frmMain
         Using writer As New StreamWriter("batst.bat")
             ' Example output is "java -Xmx1024M -Xms512M -jar craftbukkit.jar". The relative
             ' file name resolves against the current working directory.
-            writer.WriteLine("java -Xmx" & Select_Ram & "M -Xms" & Select_Ram_Minimize & "M -jar craftbukkit.jar")
+            writer.WriteLine("java -Xmx" & Select_Ram & "M -Xms" & Select_Ram_Minimum & "M -jar craftbukkit.jar")
         End Using
     End Sub
     Private Sub _Downloader_DownloadError(ByVal ex As System.Exception) Handles _Downloader.DownloadError
