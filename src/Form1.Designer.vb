@@ -31,15 +31,15 @@ Partial Class Form1
         Me.ManualMemTextBox = New System.Windows.Forms.TextBox()
         Me.ManualMemCheckBox = New System.Windows.Forms.CheckBox()
         Me.ManualMemLabel = New System.Windows.Forms.Label()
-        Me.MemEndLabel = New System.Windows.Forms.Label()
-        Me.MemMinLabel = New System.Windows.Forms.Label()
-        Me.MemMaxLabel = New System.Windows.Forms.Label()
-        Me.MemValueLabel = New System.Windows.Forms.Label()
-        Me.MemUnitLabel = New System.Windows.Forms.Label()
-        Me.MemSpacerLabel = New System.Windows.Forms.Label()
-        Me.MemNoteLabel = New System.Windows.Forms.Label()
-        Me.MemHintLabel = New System.Windows.Forms.Label()
-        Me.MemCaptionLabel = New System.Windows.Forms.Label()
+        Me.MemStop8Label = New System.Windows.Forms.Label()
+        Me.MemStop7Label = New System.Windows.Forms.Label()
+        Me.MemStop6Label = New System.Windows.Forms.Label()
+        Me.MemStop5Label = New System.Windows.Forms.Label()
+        Me.MemStop4Label = New System.Windows.Forms.Label()
+        Me.MemStop3Label = New System.Windows.Forms.Label()
+        Me.MemStop2Label = New System.Windows.Forms.Label()
+        Me.MemStop1Label = New System.Windows.Forms.Label()
+        Me.MemStop0Label = New System.Windows.Forms.Label()
         Me.MemTrackBar = New System.Windows.Forms.TrackBar()
         Me.MemTierNoteLabel = New System.Windows.Forms.Label()
         Me.TrackGroupBox = New System.Windows.Forms.GroupBox()
@@ -112,15 +112,15 @@ Partial Class Form1
         Me.MemBox.Controls.Add(Me.ManualMemTextBox)
         Me.MemBox.Controls.Add(Me.ManualMemCheckBox)
         Me.MemBox.Controls.Add(Me.ManualMemLabel)
-        Me.MemBox.Controls.Add(Me.MemEndLabel)
-        Me.MemBox.Controls.Add(Me.MemMinLabel)
-        Me.MemBox.Controls.Add(Me.MemMaxLabel)
-        Me.MemBox.Controls.Add(Me.MemValueLabel)
-        Me.MemBox.Controls.Add(Me.MemUnitLabel)
-        Me.MemBox.Controls.Add(Me.MemSpacerLabel)
-        Me.MemBox.Controls.Add(Me.MemNoteLabel)
-        Me.MemBox.Controls.Add(Me.MemHintLabel)
-        Me.MemBox.Controls.Add(Me.MemCaptionLabel)
+        Me.MemBox.Controls.Add(Me.MemStop8Label)
+        Me.MemBox.Controls.Add(Me.MemStop7Label)
+        Me.MemBox.Controls.Add(Me.MemStop6Label)
+        Me.MemBox.Controls.Add(Me.MemStop5Label)
+        Me.MemBox.Controls.Add(Me.MemStop4Label)
+        Me.MemBox.Controls.Add(Me.MemStop3Label)
+        Me.MemBox.Controls.Add(Me.MemStop2Label)
+        Me.MemBox.Controls.Add(Me.MemStop1Label)
+        Me.MemBox.Controls.Add(Me.MemStop0Label)
         Me.MemBox.Controls.Add(Me.MemTrackBar)
         Me.MemBox.Location = New System.Drawing.Point(6, 12)
         Me.MemBox.Name = "MemBox"
@@ -198,86 +198,86 @@ Partial Class Form1
         Me.ManualMemLabel.TabIndex = 10
         Me.ManualMemLabel.Text = "Set To:"
         '
-        'MemEndLabel
+        'MemStop8Label
         '
-        Me.MemEndLabel.AutoSize = True
-        Me.MemEndLabel.Location = New System.Drawing.Point(336, 43)
-        Me.MemEndLabel.Name = "MemEndLabel"
-        Me.MemEndLabel.Size = New System.Drawing.Size(47, 13)
-        Me.MemEndLabel.TabIndex = 9
-        Me.MemEndLabel.Text = "|4096MB"
+        Me.MemStop8Label.AutoSize = True
+        Me.MemStop8Label.Location = New System.Drawing.Point(336, 43)
+        Me.MemStop8Label.Name = "MemStop8Label"
+        Me.MemStop8Label.Size = New System.Drawing.Size(47, 13)
+        Me.MemStop8Label.TabIndex = 9
+        Me.MemStop8Label.Text = "|4096MB"
         '
-        'MemMinLabel
+        'MemStop7Label
         '
-        Me.MemMinLabel.AutoSize = True
-        Me.MemMinLabel.Location = New System.Drawing.Point(293, 43)
-        Me.MemMinLabel.Name = "MemMinLabel"
-        Me.MemMinLabel.Size = New System.Drawing.Size(47, 13)
-        Me.MemMinLabel.TabIndex = 8
-        Me.MemMinLabel.Text = "|1536MB"
+        Me.MemStop7Label.AutoSize = True
+        Me.MemStop7Label.Location = New System.Drawing.Point(293, 43)
+        Me.MemStop7Label.Name = "MemStop7Label"
+        Me.MemStop7Label.Size = New System.Drawing.Size(47, 13)
+        Me.MemStop7Label.TabIndex = 8
+        Me.MemStop7Label.Text = "|1536MB"
         '
-        'MemMaxLabel
+        'MemStop6Label
         '
-        Me.MemMaxLabel.AutoSize = True
-        Me.MemMaxLabel.Location = New System.Drawing.Point(251, 43)
-        Me.MemMaxLabel.Name = "MemMaxLabel"
-        Me.MemMaxLabel.Size = New System.Drawing.Size(47, 13)
-        Me.MemMaxLabel.TabIndex = 7
-        Me.MemMaxLabel.Text = "|1024MB"
+        Me.MemStop6Label.AutoSize = True
+        Me.MemStop6Label.Location = New System.Drawing.Point(251, 43)
+        Me.MemStop6Label.Name = "MemStop6Label"
+        Me.MemStop6Label.Size = New System.Drawing.Size(47, 13)
+        Me.MemStop6Label.TabIndex = 7
+        Me.MemStop6Label.Text = "|1024MB"
         '
-        'MemValueLabel
+        'MemStop5Label
         '
-        Me.MemValueLabel.AutoSize = True
-        Me.MemValueLabel.Location = New System.Drawing.Point(209, 43)
-        Me.MemValueLabel.Name = "MemValueLabel"
-        Me.MemValueLabel.Size = New System.Drawing.Size(47, 13)
-        Me.MemValueLabel.TabIndex = 6
-        Me.MemValueLabel.Text = ""
+        Me.MemStop5Label.AutoSize = True
+        Me.MemStop5Label.Location = New System.Drawing.Point(209, 43)
+        Me.MemStop5Label.Name = "MemStop5Label"
+        Me.MemStop5Label.Size = New System.Drawing.Size(47, 13)
+        Me.MemStop5Label.TabIndex = 6
+        Me.MemStop5Label.Text = ""
         '
-        'MemUnitLabel
+        'MemStop4Label
         '
-        Me.MemUnitLabel.AutoSize = True
-        Me.MemUnitLabel.Location = New System.Drawing.Point(167, 43)
-        Me.MemUnitLabel.Name = "MemUnitLabel"
-        Me.MemUnitLabel.Size = New System.Drawing.Size(47, 13)
-        Me.MemUnitLabel.TabIndex = 5
-        Me.MemUnitLabel.Text = ""
+        Me.MemStop4Label.AutoSize = True
+        Me.MemStop4Label.Location = New System.Drawing.Point(167, 43)
+        Me.MemStop4Label.Name = "MemStop4Label"
+        Me.MemStop4Label.Size = New System.Drawing.Size(47, 13)
+        Me.MemStop4Label.TabIndex = 5
+        Me.MemStop4Label.Text = ""
         '
-        'MemSpacerLabel
+        'MemStop3Label
         '
-        Me.MemSpacerLabel.AutoSize = True
-        Me.MemSpacerLabel.Location = New System.Drawing.Point(123, 43)
-        Me.MemSpacerLabel.Name = "MemSpacerLabel"
-        Me.MemSpacerLabel.Size = New System.Drawing.Size(47, 13)
-        Me.MemSpacerLabel.TabIndex = 4
-        Me.MemSpacerLabel.Text = ""
+        Me.MemStop3Label.AutoSize = True
+        Me.MemStop3Label.Location = New System.Drawing.Point(123, 43)
+        Me.MemStop3Label.Name = "MemStop3Label"
+        Me.MemStop3Label.Size = New System.Drawing.Size(47, 13)
+        Me.MemStop3Label.TabIndex = 4
+        Me.MemStop3Label.Text = ""
         '
-        'MemNoteLabel
+        'MemStop2Label
         '
-        Me.MemNoteLabel.AutoSize = True
-        Me.MemNoteLabel.Location = New System.Drawing.Point(81, 43)
-        Me.MemNoteLabel.Name = "MemNoteLabel"
-        Me.MemNoteLabel.Size = New System.Drawing.Size(47, 13)
-        Me.MemNoteLabel.TabIndex = 3
-        Me.MemNoteLabel.Text = ""
+        Me.MemStop2Label.AutoSize = True
+        Me.MemStop2Label.Location = New System.Drawing.Point(81, 43)
+        Me.MemStop2Label.Name = "MemStop2Label"
+        Me.MemStop2Label.Size = New System.Drawing.Size(47, 13)
+        Me.MemStop2Label.TabIndex = 3
+        Me.MemStop2Label.Text = ""
         '
-        'MemHintLabel
+        'MemStop1Label
         '
-        Me.MemHintLabel.AutoSize = True
-        Me.MemHintLabel.Location = New System.Drawing.Point(38, 43)
-        Me.MemHintLabel.Name = "MemHintLabel"
-        Me.MemHintLabel.Size = New System.Drawing.Size(47, 13)
-        Me.MemHintLabel.TabIndex = 2
-        Me.MemHintLabel.Text = "|2048MB"
+        Me.MemStop1Label.AutoSize = True
+        Me.MemStop1Label.Location = New System.Drawing.Point(38, 43)
+        Me.MemStop1Label.Name = "MemStop1Label"
+        Me.MemStop1Label.Size = New System.Drawing.Size(47, 13)
+        Me.MemStop1Label.TabIndex = 2
+        Me.MemStop1Label.Text = "|2048MB"
         '
-        'MemCaptionLabel
+        'MemStop0Label
         '
-        Me.MemCaptionLabel.AutoSize = True
-        Me.MemCaptionLabel.Location = New System.Drawing.Point(2, 43)
-        Me.MemCaptionLabel.Name = "MemCaptionLabel"
-        Me.MemCaptionLabel.Size = New System.Drawing.Size(41, 13)
-        Me.MemCaptionLabel.TabIndex = 1
-        Me.MemCaptionLabel.Text = "Default"
+        Me.MemStop0Label.AutoSize = True
+        Me.MemStop0Label.Location = New System.Drawing.Point(2, 43)
+        Me.MemStop0Label.Name = "MemStop0Label"
+        Me.MemStop0Label.Size = New System.Drawing.Size(41, 13)
+        Me.MemStop0Label.TabIndex = 1
+        Me.MemStop0Label.Text = "Default"
         '
         'MemTrackBar
         '
@@ -880,15 +880,15 @@ Partial Class Form1
     End Sub
     Friend WithEvents MemBox As System.Windows.Forms.GroupBox
     Friend WithEvents MemTrackBar As System.Windows.Forms.TrackBar
-    Friend WithEvents MemHintLabel As System.Windows.Forms.Label
-    Friend WithEvents MemCaptionLabel As System.Windows.Forms.Label
-    Friend WithEvents MemMinLabel As System.Windows.Forms.Label
-    Friend WithEvents MemMaxLabel As System.Windows.Forms.Label
-    Friend WithEvents MemValueLabel As System.Windows.Forms.Label
-    Friend WithEvents MemUnitLabel As System.Windows.Forms.Label
-    Friend WithEvents MemSpacerLabel As System.Windows.Forms.Label
-    Friend WithEvents MemNoteLabel As System.Windows.Forms.Label
-    Friend WithEvents MemEndLabel As System.Windows.Forms.Label
+    Friend WithEvents MemStop1Label As System.Windows.Forms.Label
+    Friend WithEvents MemStop0Label As System.Windows.Forms.Label
+    Friend WithEvents MemStop7Label As System.Windows.Forms.Label
+    Friend WithEvents MemStop6Label As System.Windows.Forms.Label
+    Friend WithEvents MemStop5Label As System.Windows.Forms.Label
+    Friend WithEvents MemStop4Label As System.Windows.Forms.Label
+    Friend WithEvents MemStop3Label As System.Windows.Forms.Label
+    Friend WithEvents MemStop2Label As System.Windows.Forms.Label
+    Friend WithEvents MemStop8Label As System.Windows.Forms.Label
     Friend WithEvents ManualMemCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents ManualMemLabel As System.Windows.Forms.Label
     Friend WithEvents ManualMemTextBox As System.Windows.Forms.TextBox
