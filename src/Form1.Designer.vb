@@ -52,12 +52,12 @@ Partial Class Form1
         Me.SetNpcsLabel = New System.Windows.Forms.Label()
         Me.NpcsLabel = New System.Windows.Forms.Label()
         Me.SetAnimalsLabel = New System.Windows.Forms.Label()
-        Me.WorldSeedLabel = New System.Windows.Forms.Label()
+        Me.AnimalsHintLabel = New System.Windows.Forms.Label()
         Me.SetMemLabel = New System.Windows.Forms.Label()
         Me.MemSetNoteLabel = New System.Windows.Forms.Label()
         Me.WorldGroupBox = New System.Windows.Forms.GroupBox()
         Me.StructuresCheckBox = New System.Windows.Forms.CheckBox()
-        Me.DifficultyHintLabel = New System.Windows.Forms.Label()
+        Me.StructuresTitleLabel = New System.Windows.Forms.Label()
         Me.MonstersCheckBox = New System.Windows.Forms.CheckBox()
         Me.MonstersLabel = New System.Windows.Forms.Label()
         Me.WorldTypeComboBox = New System.Windows.Forms.ComboBox()
@@ -74,7 +74,7 @@ Partial Class Form1
         Me.WorldNameLabel = New System.Windows.Forms.Label()
         Me.OptionsGroupBox = New System.Windows.Forms.GroupBox()
         Me.DistanceTextBox = New System.Windows.Forms.TextBox()
-        Me.PvpHintLabel = New System.Windows.Forms.Label()
+        Me.DistanceLabel = New System.Windows.Forms.Label()
         Me.DifficultyComboBox = New System.Windows.Forms.ComboBox()
         Me.DifficultyLabel = New System.Windows.Forms.Label()
         Me.PvpCheckBox = New System.Windows.Forms.CheckBox()
@@ -84,7 +84,7 @@ Partial Class Form1
         Me.ServerGroupBox = New System.Windows.Forms.GroupBox()
         Me.SurvivalRadioButton = New System.Windows.Forms.RadioButton()
         Me.CreativeRadioButton = New System.Windows.Forms.RadioButton()
-        Me.SpawnHintLabel = New System.Windows.Forms.Label()
+        Me.GameModeLabel = New System.Windows.Forms.Label()
         Me.PremiumCheckBox = New System.Windows.Forms.CheckBox()
         Me.PremiumLabel = New System.Windows.Forms.Label()
         Me.PlayersTextBox = New System.Windows.Forms.TextBox()
@@ -310,7 +310,7 @@ Partial Class Form1
         Me.TrackGroupBox.Controls.Add(Me.SetNpcsLabel)
         Me.TrackGroupBox.Controls.Add(Me.NpcsLabel)
         Me.TrackGroupBox.Controls.Add(Me.SetAnimalsLabel)
-        Me.TrackGroupBox.Controls.Add(Me.WorldSeedLabel)
+        Me.TrackGroupBox.Controls.Add(Me.AnimalsHintLabel)
         Me.TrackGroupBox.Controls.Add(Me.SetMemLabel)
         Me.TrackGroupBox.Controls.Add(Me.MemSetNoteLabel)
         Me.TrackGroupBox.Location = New System.Drawing.Point(9, 333)
@@ -406,14 +406,14 @@ Partial Class Form1
         Me.SetAnimalsLabel.TabIndex = 3
         Me.SetAnimalsLabel.Text = "Enabled"
         '
-        'WorldSeedLabel
+        'AnimalsHintLabel
         '
-        Me.WorldSeedLabel.AutoSize = True
-        Me.WorldSeedLabel.Location = New System.Drawing.Point(57, 17)
-        Me.WorldSeedLabel.Name = "WorldSeedLabel"
-        Me.WorldSeedLabel.Size = New System.Drawing.Size(46, 13)
-        Me.WorldSeedLabel.TabIndex = 2
-        Me.WorldSeedLabel.Text = ""
+        Me.AnimalsHintLabel.AutoSize = True
+        Me.AnimalsHintLabel.Location = New System.Drawing.Point(57, 17)
+        Me.AnimalsHintLabel.Name = "AnimalsHintLabel"
+        Me.AnimalsHintLabel.Size = New System.Drawing.Size(46, 13)
+        Me.AnimalsHintLabel.TabIndex = 2
+        Me.AnimalsHintLabel.Text = ""
         '
         'SetMemLabel
         '
@@ -437,7 +437,7 @@ Partial Class Form1
         'WorldGroupBox
         '
         Me.WorldGroupBox.Controls.Add(Me.StructuresCheckBox)
-        Me.WorldGroupBox.Controls.Add(Me.DifficultyHintLabel)
+        Me.WorldGroupBox.Controls.Add(Me.StructuresTitleLabel)
         Me.WorldGroupBox.Controls.Add(Me.MonstersCheckBox)
         Me.WorldGroupBox.Controls.Add(Me.MonstersLabel)
         Me.WorldGroupBox.Controls.Add(Me.WorldTypeComboBox)
@@ -470,14 +470,14 @@ Partial Class Form1
         Me.StructuresCheckBox.TabIndex = 15
         Me.StructuresCheckBox.UseVisualStyleBackColor = True
         '
-        'DifficultyHintLabel
+        'StructuresTitleLabel
         '
-        Me.DifficultyHintLabel.AutoSize = True
-        Me.DifficultyHintLabel.Location = New System.Drawing.Point(5, 175)
-        Me.DifficultyHintLabel.Name = "DifficultyHintLabel"
-        Me.DifficultyHintLabel.Size = New System.Drawing.Size(103, 13)
-        Me.DifficultyHintLabel.TabIndex = 14
-        Me.DifficultyHintLabel.Text = "Generate Structures:"
+        Me.StructuresTitleLabel.AutoSize = True
+        Me.StructuresTitleLabel.Location = New System.Drawing.Point(5, 175)
+        Me.StructuresTitleLabel.Name = "StructuresTitleLabel"
+        Me.StructuresTitleLabel.Size = New System.Drawing.Size(103, 13)
+        Me.StructuresTitleLabel.TabIndex = 14
+        Me.StructuresTitleLabel.Text = "Generate Structures:"
         '
         'MonstersCheckBox
         '
@@ -615,7 +615,7 @@ Partial Class Form1
         'OptionsGroupBox
         '
         Me.OptionsGroupBox.Controls.Add(Me.DistanceTextBox)
-        Me.OptionsGroupBox.Controls.Add(Me.PvpHintLabel)
+        Me.OptionsGroupBox.Controls.Add(Me.DistanceLabel)
         Me.OptionsGroupBox.Controls.Add(Me.DifficultyComboBox)
         Me.OptionsGroupBox.Controls.Add(Me.DifficultyLabel)
         Me.OptionsGroupBox.Controls.Add(Me.PvpCheckBox)
@@ -638,14 +638,14 @@ Partial Class Form1
         Me.DistanceTextBox.TabIndex = 9
         Me.DistanceTextBox.Text = ""
         '
-        'PvpHintLabel
+        'DistanceLabel
         '
-        Me.PvpHintLabel.AutoSize = True
-        Me.PvpHintLabel.Location = New System.Drawing.Point(8, 81)
-        Me.PvpHintLabel.Name = "PvpHintLabel"
-        Me.PvpHintLabel.Size = New System.Drawing.Size(78, 13)
-        Me.PvpHintLabel.TabIndex = 8
-        Me.PvpHintLabel.Text = "Build Height Set"
+        Me.DistanceLabel.AutoSize = True
+        Me.DistanceLabel.Location = New System.Drawing.Point(8, 81)
+        Me.DistanceLabel.Name = "DistanceLabel"
+        Me.DistanceLabel.Size = New System.Drawing.Size(78, 13)
+        Me.DistanceLabel.TabIndex = 8
+        Me.DistanceLabel.Text = "Build Height Set"
         '
         'DifficultyComboBox
         '
@@ -708,7 +708,7 @@ Partial Class Form1
         '
         Me.ServerGroupBox.Controls.Add(Me.SurvivalRadioButton)
         Me.ServerGroupBox.Controls.Add(Me.CreativeRadioButton)
-        Me.ServerGroupBox.Controls.Add(Me.SpawnHintLabel)
+        Me.ServerGroupBox.Controls.Add(Me.GameModeLabel)
         Me.ServerGroupBox.Controls.Add(Me.PremiumCheckBox)
         Me.ServerGroupBox.Controls.Add(Me.PremiumLabel)
         Me.ServerGroupBox.Controls.Add(Me.PlayersTextBox)
@@ -746,14 +746,14 @@ Partial Class Form1
         Me.CreativeRadioButton.Text = ""
         Me.CreativeRadioButton.UseVisualStyleBackColor = True
         '
-        'SpawnHintLabel
+        'GameModeLabel
         '
-        Me.SpawnHintLabel.AutoSize = True
-        Me.SpawnHintLabel.Location = New System.Drawing.Point(7, 102)
-        Me.SpawnHintLabel.Name = "SpawnHintLabel"
-        Me.SpawnHintLabel.Size = New System.Drawing.Size(64, 13)
-        Me.SpawnHintLabel.TabIndex = 8
-        Me.SpawnHintLabel.Text = "GameMode:"
+        Me.GameModeLabel.AutoSize = True
+        Me.GameModeLabel.Location = New System.Drawing.Point(7, 102)
+        Me.GameModeLabel.Name = "GameModeLabel"
+        Me.GameModeLabel.Size = New System.Drawing.Size(64, 13)
+        Me.GameModeLabel.TabIndex = 8
+        Me.GameModeLabel.Text = "GameMode:"
         '
         'PremiumCheckBox
         '
@@ -906,7 +906,7 @@ Partial Class Form1
     Friend WithEvents AnimalsCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents AnimalsLabel As System.Windows.Forms.Label
     Friend WithEvents SetAnimalsLabel As System.Windows.Forms.Label
-    Friend WithEvents WorldSeedLabel As System.Windows.Forms.Label
+    Friend WithEvents AnimalsHintLabel As System.Windows.Forms.Label
     Friend WithEvents WorldSeedTextBox As System.Windows.Forms.TextBox
     Friend WithEvents SeedHintLabel As System.Windows.Forms.Label
     Friend WithEvents SetNpcsLabel As System.Windows.Forms.Label
@@ -919,7 +919,7 @@ Partial Class Form1
     Friend WithEvents SetHeightLabel As System.Windows.Forms.Label
     Friend WithEvents WorldTypeComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents WorldTypeLabel As System.Windows.Forms.Label
-    Friend WithEvents DifficultyHintLabel As System.Windows.Forms.Label
+    Friend WithEvents StructuresTitleLabel As System.Windows.Forms.Label
     Friend WithEvents MonstersCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents MonstersLabel As System.Windows.Forms.Label
     Friend WithEvents StructuresCheckBox As System.Windows.Forms.CheckBox
@@ -932,7 +932,7 @@ Partial Class Form1
     Friend WithEvents NetherLabel As System.Windows.Forms.Label
     Friend WithEvents PvpCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents PvpLabel As System.Windows.Forms.Label
-    Friend WithEvents PvpHintLabel As System.Windows.Forms.Label
+    Friend WithEvents DistanceLabel As System.Windows.Forms.Label
     Friend WithEvents DifficultyComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents DifficultyLabel As System.Windows.Forms.Label
     Friend WithEvents DistanceTextBox As System.Windows.Forms.TextBox
@@ -943,7 +943,7 @@ Partial Class Form1
     Friend WithEvents PortLabel As System.Windows.Forms.Label
     Friend WithEvents PlayersTextBox As System.Windows.Forms.TextBox
     Friend WithEvents PlayersLabel As System.Windows.Forms.Label
-    Friend WithEvents SpawnHintLabel As System.Windows.Forms.Label
+    Friend WithEvents GameModeLabel As System.Windows.Forms.Label
     Friend WithEvents PremiumCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents PremiumLabel As System.Windows.Forms.Label
     Friend WithEvents SurvivalRadioButton As System.Windows.Forms.RadioButton
